@@ -133,6 +133,33 @@ Partial Public Class chrono_gr
         seconde10.Text = "0"
 
     End Sub
+    '-------------------------------
+    '----LIJST = kiest de duur van dalend---
+    '---------------------------------------------------
+    Private Sub lijst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lijst1.Click, lijst2.Click, lijst3.Click, lijst4.Click, lijst5.Click, lijst6.Click, lijst7.Click, lijst8.Click, lijst9.Click, lijst10.Click, lijst11.Click, lijst12.Click
+
+        ' The label reads "m.ss min.": lbTel gets that duration in seconds, as the plain digits
+        ' tChronoSec1_Tick compares, and the running digits show it as m:ss.
+        Dim keuze As String = CType(sender, System.Windows.Forms.Label).Text
+        lbTel.Text = Val(keuze.Substring(0, 1)) * 60 + Val(keuze.Substring(2, 2))
+        tijdmin1.Text = keuze.Substring(0, 1)
+        tijdsec10.Text = keuze.Substring(2, 1)
+        tijdsec1.Text = keuze.Substring(3, 1)
+        lijstgroep.Visible = False
+        btStart.Visible = True
+        btStop.Visible = True
+
+    End Sub
+    '--------------------------------
+    '----EINDSIGNAAL = dalend is op 0---
+    '----------------------------
+    Private Sub Timer1100_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1100.Tick
+
+        ' The signal plays until Stop sets lbTel to "0", after which Timer10_Tick clears audio.URL.
+        Timer1100.Enabled = False
+        audio.URL = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "signaal.wav")
+
+    End Sub
 #End Region
 
 

@@ -20,22 +20,11 @@ Public Class ChronoTests
             Klik(f.btStart)
             Assert.Equal("00:00", Onder(f))
             ' Every tick that changes the running display moves it on by exactly one second.
-            Dim getoond As New List(Of String) From {Lopend(f)}
-            Dim rondes = 0
-            While f.tChronoSec2.Enabled AndAlso rondes < 2000
-                For Each t As Timer In {f.tChronoSec1, f.tChronoSec2, f.tChronoSec3, f.tChronoSec4}
-                    If t.Enabled Then
-                        Tik(t)
-                        If Lopend(f) <> getoond.Last() Then getoond.Add(Lopend(f))
-                    End If
-                Next
-                rondes += 1
-            End While
-            Dim verwacht = Enumerable.Range(0, 1801).Select(Function(s) Format(s \ 60, "00") & ":" & Format(s Mod 60, "00")).ToList()
+            Dim verwacht = Enumerable.Range(0, 1801).Select(AddressOf MmSs).ToList()
             verwacht.Add("00:00")
-            Assert.Equal(verwacht, getoond)
+            Assert.Equal(verwacht, Verloop(f, f.tChronoSec2))
             Assert.Equal("30:00", Onder(f))
-            Assert.Equal({False, False, False}, Tijdmeters(f).Take(3))
+            Assert.Equal({False, False, False}, Aan(f).Take(3))
             Assert.True(f.btStijgend.Visible And f.btDalend.Visible)
         End Using
     End Sub
@@ -52,7 +41,7 @@ Public Class ChronoTests
             Assert.Equal("00:00", Lopend(f))
             Assert.Equal("0", f.lbTel.Text)
             Assert.Equal("0", f.lbTel1.Text)
-            Assert.Equal({False, False, False, False}, Tijdmeters(f))
+            Assert.Equal({False, False, False, False}, Aan(f))
             Assert.True(f.btStijgend.Visible And f.btDalend.Visible)
         End Using
     End Sub
@@ -64,13 +53,36 @@ Public Class ChronoTests
             Klik(f.btStart)
             Seconden(f, 5)
             Klik(f.btPauze)
-            Assert.Equal({False, False, False, False}, Tijdmeters(f))
+            Assert.Equal({False, False, False, False}, Aan(f))
             Seconden(f, 1)
             Assert.Equal("00:05", Lopend(f))
             Klik(f.btVerder)
-            Assert.Equal({True, True, True, True}, Tijdmeters(f))
+            Assert.Equal({True, True, True, True}, Aan(f))
             Seconden(f, 1)
             Assert.Equal("00:06", Lopend(f))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub DalendTeltGekozenDuurAfEnGeeftSignaal()
+        Using f = Geopend()
+            Klik(f.btDalend)
+            Assert.True(f.lijstgroep.Visible)
+            Klik(f.lijst7)
+            Assert.False(f.lijstgroep.Visible)
+            Assert.True(f.btStart.Visible And f.btStop.Visible)
+            Assert.Equal("03:30", Lopend(f))
+            Klik(f.btStart)
+            Assert.Equal(Enumerable.Range(0, 211).Reverse().Select(AddressOf MmSs), Verloop(f, f.tChronoSec1))
+            Assert.True(f.Timer1100.Enabled)
+            Tik(f.Timer1100)
+            Assert.False(f.Timer1100.Enabled)
+            Assert.True(IO.File.Exists(f.audio.URL))
+            Klik(f.btStop)
+            Assert.Equal("0", f.lbTel.Text)
+            Tik(f.Timer10)
+            Assert.Equal("", f.audio.URL)
+            Assert.True(f.btStijgend.Visible And f.btDalend.Visible)
         End Using
     End Sub
 

@@ -2050,6 +2050,10 @@ Partial Public Class chrono_gr
             ' whatever it held when counting began, so it must already read 0 for times under ten
             ' minutes to display correctly.
             tijdmin10.Text = "1"
+            ' tChronoSec3 goes on from here: it is started anew, so its first step, to 10:01, comes one
+            ' second after this one and not in the same round of ticks.
+            tChronoSec3.Enabled = False
+            tChronoSec3.Enabled = True
         End If
     End Sub
 

@@ -1963,6 +1963,10 @@ Partial Public Class chrono_gr
             ' minutes tens digit is never touched here, so it shows whatever that label already
             ' held.
             tijdmin10.Text = "2"
+            ' tChronoSec4 goes on from here: it is started anew, so its first step, to 20:01, comes one
+            ' second after this one and not in the same round of ticks.
+            tChronoSec4.Enabled = False
+            tChronoSec4.Enabled = True
         End If
 
     End Sub

@@ -43,6 +43,17 @@ Module Bediening
         Return getoond
     End Function
 
+    ' Lets the real timers run until the count-up counter lbTel1 moves on, then half a second more.
+    Sub LaatLopen(ByVal f As chrono_gr)
+        Dim teller = f.lbTel1.Text
+        Dim klok = Diagnostics.Stopwatch.StartNew()
+        Do While f.lbTel1.Text = teller Or klok.ElapsedMilliseconds < 500
+            If f.lbTel1.Text <> teller Then klok.Restart() : teller = f.lbTel1.Text
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop
+    End Sub
+
     Function MmSs(ByVal seconden As Integer) As String
         Return Format(seconden \ 60, "00") & ":" & Format(seconden Mod 60, "00")
     End Function

@@ -30,6 +30,22 @@ Public Class ChronoTests
     End Sub
 
     <Fact>
+    Sub StijgendToontTienEnTwintigMinutenBijDeOverdracht()
+        Using f = Geopend()
+            Klik(f.btStijgend)
+            Klik(f.btStart)
+            For Each grens In {"10:00", "20:00"}
+                Seconden(f, 599)
+                ' Pauze and Verder switch the four timers on together again, as Start does.
+                Klik(f.btPauze)
+                Klik(f.btVerder)
+                LaatLopen(f)
+                Assert.Equal(grens, Lopend(f))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Sub StopZetLopendeTijdOnder()
         Using f = Geopend()
             Klik(f.btStijgend)

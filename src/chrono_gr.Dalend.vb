@@ -1646,7 +1646,7 @@ Partial Public Class chrono_gr
     If lbTel.Text = "50" Then
       lbTel.Text = "49"
       tijdsec1.Text = "9"
-      Me.tijdsec10.Text = "4"
+      tijdsec10.Text = "4"
       Exit Sub
     End If
     If lbTel.Text = "49" Then
@@ -1908,8 +1908,8 @@ Partial Public Class chrono_gr
     ' handler does nothing further unless the count is rewritten. If tChronoSec1 is enabled again
     ' without that, its first tick repeats this hand-over and stops it again.
     If lbTel.Text = "1x" Then
-      ' Starts the next timed step. This branch needs no Exit Sub because it is the last test in
-      ' the chain.
+      ' Starts the end signal (Timer1100). This branch needs no Exit Sub because it is the last
+      ' test in the chain.
       Timer1100.Enabled = True
       ' Disabling the timer inside its own Tick handler stops further ticks, while this call still
       ' runs to its end. Nothing here resets lbTel.Text or the digits, so they keep showing "1x"

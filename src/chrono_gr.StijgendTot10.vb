@@ -2036,7 +2036,7 @@ Partial Public Class chrono_gr
             ' This is the last branch, at 600 seconds, and it shows 10:00 by writing all four
             ' digit labels in one tick. The counter becomes "601", which no branch tests. Every
             ' later tick therefore falls through the whole If chain and leaves every label
-            ' unchanged, so the display holds 10:00. Nothing in this handler stops the timer, so
+            ' unchanged, and tChronoSec3 counts on. Nothing in this handler stops the timer, so
             ' ticks keep arriving and doing nothing.
             lbTel1.Text = "601"
             tijdsec1.Text = "0"
@@ -2046,7 +2046,7 @@ Partial Public Class chrono_gr
             ' The minute digit returns to 0 because 600 / 60 = 10 does not fit in one digit. The
             ' carry goes to tijdmin10 on the next line.
             tijdmin1.Text = "0"
-            ' This is the only place tijdmin10 is written. For the first 599 ticks it shows
+            ' This is the only place this handler writes tijdmin10. For the first 599 ticks it shows
             ' whatever it held when counting began, so it must already read 0 for times under ten
             ' minutes to display correctly.
             tijdmin10.Text = "1"
